@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ' Plays the host program's part: one UI thread with a main window, on which SolnoTia is created
 ' (so that its AsyncOperations post there) and its public calls are made.
 Friend Module Host
