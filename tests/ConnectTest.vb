@@ -1,0 +1,36 @@
+Public Class ConnectTest
+    <Test>
+    Public Sub ConnectReadsTheDevicesState()
+        Using device As New StandIn("--model 37 --sequence")
+            Dim daltalin As SolnoTia = OnUi(Function() New SolnoTia())
+            Dim connected As New ManualResetEvent(False)
+            AddHandler daltalin.FirstConnect, Sub() connected.Set()
+            Assert.IsTrue(OnUi(Function() daltalin.Connect("127.0.0.1", device.Port)))
+            Assert.IsTrue(connected.WaitOne(5000))
+            Assert.AreEqual("Ethernet relay stand-in ETH-37", daltalin.YM_Con_DeviceName)
+            Assert.AreEqual("0", daltalin.YM_Parse8)
+            Assert.AreEqual(0, daltalin.YM_TimeOutActive)
+            Assert.AreEqual(0, daltalin.YM_SecIndex)
+            Assert.AreEqual("TimeOut = 0", daltalin.YM_TimeoutStatus)
+            Assert.AreEqual(1, daltalin.YM_ProgrammSequenceAktive)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ConnectWhereNothingListensShowsTheErrorBoxAndReturnsFalse()
+        Dim daltalin As SolnoTia = OnUi(Function() New SolnoTia())
+        Dim result As Boolean = True
+        Dim returned As New ManualResetEvent(False)
+        Post(Sub()
+                 result = daltalin.Connect("127.0.0.1", StandIn.FreePort())
+                 returned.Set()
+             End Sub)
+        Dim box As Form = WaitForForm("Daltalin®")
+        OnUi(Function()
+                 box.Close()
+                 Return True
+             End Function)
+        Assert.IsTrue(returned.WaitOne(5000))
+        Assert.IsFalse(result)
+    End Sub
+End Class
