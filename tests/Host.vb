@@ -23,6 +23,11 @@ Friend Module Host
         Return CType(window.Invoke(f), T)
     End Function
 
+    Sub OnUiDo(ByVal a As Action)
+        EnsureStarted()
+        window.Invoke(a)
+    End Sub
+
     ' Starts a call on the UI thread without waiting for it (a dialog's ShowDialog blocks).
     Sub Post(ByVal a As Action)
         EnsureStarted()
@@ -38,11 +43,11 @@ Friend Module Host
         Return condition()
     End Function
 
-    ' Waits for an open form of that name (or title) and returns it.
+    ' Waits for an open form of that name (or title, or class) and returns it.
     Function WaitForForm(ByVal nameOrText As String) As Form
         Dim found As Form = Nothing
         Eventually(Function()
-                       found = OnUi(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = nameOrText OrElse f.Text = nameOrText))
+                       found = OnUi(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = nameOrText OrElse f.Text = nameOrText OrElse f.GetType().Name = nameOrText))
                        Return found IsNot Nothing
                    End Function)
         Assert.IsNotNull(found, "no open form " & nameOrText)
@@ -58,9 +63,6 @@ Friend Module Host
     End Function
 
     Sub Click(ByVal f As Form, ByVal name As String)
-        OnUi(Function()
-                 CType(Ctl(f, name), Button).PerformClick()
-                 Return True
-             End Function)
+        OnUiDo(Sub() CType(Ctl(f, name), Button).PerformClick())
     End Sub
 End Module

@@ -14,6 +14,26 @@ Friend Class StandIn
         Assert.IsTrue(listening.WaitOne(10000), "the stand-in did not start")
     End Sub
 
+    ' A SolnoTia created on the host's UI thread, connected to this stand-in after its FirstConnect.
+    Function Connect(Optional ByVal daltalin As SolnoTia = Nothing) As SolnoTia
+        If daltalin Is Nothing Then daltalin = OnUi(Function() New SolnoTia())
+        Dim connected As New ManualResetEvent(False)
+        AddHandler daltalin.FirstConnect, Sub() connected.Set()
+        Assert.IsTrue(OnUi(Function() daltalin.Connect("127.0.0.1", Port)))
+        Assert.IsTrue(connected.WaitOne(5000), "no FirstConnect")
+        Return daltalin
+    End Function
+
+    ' Arms the watchdog through the named TIMEOUT_INTERVAL_AND_CHANNEL_* call, loses the line so that no ping
+    ' comes, stops the pings, waits until the watchdog trips and connects again.
+    Sub Trip(ByVal daltalin As SolnoTia, ByVal method As String, ByVal interval As Byte, ByVal fallback() As Byte)
+        OnUiDo(Sub() CallByName(daltalin, method, CallType.Method, New Object() {interval}.Concat(fallback.Cast(Of Object)()).ToArray()))
+        Assert.IsTrue(OnUi(Function() daltalin.Disconnect()))
+        OnUiDo(Sub() daltalin.TIMEOUT_DISABLE())
+        Thread.Sleep(interval * 20 + 500)
+        Connect(daltalin)
+    End Sub
+
     Shared Function FreePort() As Integer
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
