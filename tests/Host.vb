@@ -43,11 +43,11 @@ Friend Module Host
         Return condition()
     End Function
 
-    ' Waits for an open form of that name (or title, or class) and returns it.
+    ' Waits for an open form of that name (or title, or class) and returns the newest.
     Function WaitForForm(ByVal nameOrText As String) As Form
         Dim found As Form = Nothing
         Eventually(Function()
-                       found = OnUi(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = nameOrText OrElse f.Text = nameOrText OrElse f.GetType().Name = nameOrText))
+                       found = OnUi(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Name = nameOrText OrElse f.Text = nameOrText OrElse f.GetType().Name = nameOrText))
                        Return found IsNot Nothing
                    End Function)
         Assert.IsNotNull(found, "no open form " & nameOrText)
