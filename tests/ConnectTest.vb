@@ -11,8 +11,20 @@ Public Class ConnectTest
             Assert.AreEqual("0", daltalin.YM_Parse8)
             Assert.AreEqual(0, daltalin.YM_TimeOutActive)
             Assert.AreEqual(0, daltalin.YM_SecIndex)
+            Assert.IsFalse(daltalin.YM_TimeOutChecked)
             Assert.AreEqual("TimeOut = 0", daltalin.YM_TimeoutStatus)
             Assert.AreEqual(1, daltalin.YM_ProgrammSequenceAktive)
+        End Using
+    End Sub
+
+    ' Models 40 to 44 have no outputs: their FirstConnect carries the name and the network data alone.
+    <Test>
+    Public Sub FirstConnectOfAModelWithoutOutputs()
+        Using device As New StandIn("--model 42 --sequence")
+            Dim daltalin As SolnoTia = device.Connect()
+            Assert.AreEqual("Ethernet relay stand-in ETH-42", daltalin.YM_Con_DeviceName)
+            Assert.AreEqual(1, daltalin.YM_ProgrammSequenceAktive)
+            Assert.IsNull(daltalin.YM_Parse1)
         End Using
     End Sub
 

@@ -56,10 +56,7 @@ Public Class IpSettingsTest
     <Test>
     Public Sub WriteProtectionDisablesSetAndShowsTheNotice()
         Using device As New StandIn("--write-protect")
-            Dim daltalin As SolnoTia = device.Connect()
-            Dim status As New ManualResetEvent(False)
-            AddHandler daltalin.DuringConnected, Sub() status.Set()
-            Assert.IsTrue(status.WaitOne(5000))
+            Dim daltalin As SolnoTia = device.ConnectUntilStatus()
             Post(Sub() daltalin.CALL_IP_SETTINGS())
             Dim dialog As Form = WaitForForm("IPvalidate")
             Assert.IsFalse(OnUi(Function() Ctl(dialog, "btnSetNewData").Enabled))

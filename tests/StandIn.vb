@@ -24,6 +24,15 @@ Friend Class StandIn
         Return daltalin
     End Function
 
+    ' Connects and waits for the first status, which tells NewIP.
+    Function ConnectUntilStatus() As SolnoTia
+        Dim daltalin As SolnoTia = Connect()
+        Dim status As New ManualResetEvent(False)
+        AddHandler daltalin.DuringConnected, Sub() status.Set()
+        Assert.IsTrue(status.WaitOne(5000), "no status")
+        Return daltalin
+    End Function
+
     ' Arms the watchdog through the named TIMEOUT_INTERVAL_AND_CHANNEL_* call, loses the line so that no ping
     ' comes, stops the pings, waits until the watchdog trips and connects again.
     Sub Trip(ByVal daltalin As SolnoTia, ByVal method As String, ByVal interval As Byte, ByVal fallback() As Byte)

@@ -30,10 +30,7 @@ Public Class UserSettingsTest
     <Test>
     Public Sub WriteProtectionShowsTheNoticeAndDisablesSetAndDelete()
         Using device As New StandIn("--write-protect")
-            Dim daltalin As SolnoTia = device.Connect()
-            Dim status As New ManualResetEvent(False)
-            AddHandler daltalin.DuringConnected, Sub() status.Set()
-            Assert.IsTrue(status.WaitOne(5000))
+            Dim daltalin As SolnoTia = device.ConnectUntilStatus()
             Post(Sub() daltalin.CALL_USER_SETTINGS())
             Dim dialog As Form = WaitForForm("UserLogin")
             Assert.IsTrue(OnUi(Function() Ctl(dialog, "Label1").Visible))
