@@ -43,8 +43,8 @@ Module DeviceStandIn
         Array.Copy(given, inputs, Math.Min(given.Length, inputs.Length))
         ip = "127.0.0.1" : mask = "255.0.0.0" : gateway = "127.0.0.1" : devicePort = CStr(port)
 
-        Dim watchdog As New Thread(AddressOf Watch) With {.IsBackground = True}
-        watchdog.Start()
+        Dim watcher As New Thread(AddressOf Watch) With {.IsBackground = True}
+        watcher.Start()
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine("Device stand-in, model " & model & ", listening on 127.0.0.1:" & port)

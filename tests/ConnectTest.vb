@@ -2,11 +2,7 @@ Public Class ConnectTest
     <Test>
     Public Sub ConnectReadsTheDevicesState()
         Using device As New StandIn("--model 37 --sequence")
-            Dim daltalin As SolnoTia = OnUi(Function() New SolnoTia())
-            Dim connected As New ManualResetEvent(False)
-            AddHandler daltalin.FirstConnect, Sub() connected.Set()
-            Assert.IsTrue(OnUi(Function() daltalin.Connect("127.0.0.1", device.Port)))
-            Assert.IsTrue(connected.WaitOne(5000))
+            Dim daltalin As SolnoTia = device.Connect() ' asserts True and the FirstConnect event
             Assert.AreEqual("Ethernet relay stand-in ETH-37", daltalin.YM_Con_DeviceName)
             Assert.AreEqual("0", daltalin.YM_Parse8)
             Assert.AreEqual(0, daltalin.YM_TimeOutActive)
