@@ -227,6 +227,7 @@ Public Class SolnoTia
 
     Public Sub TIMEOUT_DISABLE()
         Me.Send("0|0|0|0|0|" & vbCrLf)
+        BGW.WorkerSupportsCancellation = True
         BGW.CancelAsync()
     End Sub
     Private Sub New_IP_SET_OK()

@@ -15,6 +15,21 @@ Public Class WatchdogTest
         End Using
     End Sub
 
+    <Test>
+    Public Sub ANewHostTurnsOffAWatchdogArmedBeforeItStarted()
+        Using device As New StandIn()
+            Dim earlier As SolnoTia = device.Connect()
+            OnUiDo(Sub() earlier.TIMEOUT_INTERVAL_AND_CHANNEL_64(40, 1, 1, 1, 1, 0, 0, 0, 5))
+            Thread.Sleep(300)
+            Assert.IsTrue(OnUi(Function() earlier.Disconnect()))
+            OnUiDo(Sub() earlier.TIMEOUT_DISABLE())
+            Dim daltalin As SolnoTia = device.Connect()
+            Assert.AreEqual(1, daltalin.YM_TimeOutActive)
+            Assert.DoesNotThrow(Sub() OnUiDo(Sub() daltalin.TIMEOUT_DISABLE()))
+            Assert.IsTrue(Eventually(Function() daltalin.YM_TimeOutActive = 0))
+        End Using
+    End Sub
+
     ' The tripped device's FirstConnect, as each model group lays it out.
     <TestCase(26, "TIMEOUT_INTERVAL_AND_CHANNEL_8", 27, 0, New Byte() {11})>
     <TestCase(31, "TIMEOUT_INTERVAL_AND_CHANNEL_16", 31, 1, New Byte() {11, 12})>
