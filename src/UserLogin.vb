@@ -76,7 +76,20 @@ Public Class UserLogin
         Button2.PerformClick()
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        DaltalinCom.SET_NEW_USER_LOGIN("", "", "", "", ComboBox1.Text)
+
+        ' Button2 empties the four text boxes and reads the emptied user back.
+        Button2.PerformClick()
+    End Sub
+
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
+        For Each userIndex As String In ComboBox1.Items
+            DaltalinCom.SET_NEW_USER_LOGIN("", "", "", "", userIndex)
+        Next
+
+        Button2.PerformClick()
     End Sub
 End Class
