@@ -34,10 +34,7 @@ Public Class ConnectTest
                  returned.Set()
              End Sub)
         Dim box As Form = WaitForForm("Daltalin®")
-        OnUi(Function()
-                 box.Close()
-                 Return True
-             End Function)
+        OnUiDo(Sub() box.Close())
         Assert.IsTrue(returned.WaitOne(5000))
         Assert.IsFalse(result)
     End Sub
