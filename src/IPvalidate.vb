@@ -40,6 +40,12 @@ Public Class IPvalidate
             Label2.Text = "The Port field can not be empty"
             Exit Sub
         End If
+        ' Pasted text passes the KeyPress check, so the digits are checked here too.
+        If Not Regex.IsMatch(txtNewPort.Text, "^[0-9]+$") Then
+            Label2.Visible = True
+            Label2.Text = "Please enter only number"
+            Exit Sub
+        End If
         ' MaxLength 5 still allows values up to 99999, so the range is checked here.
         If CInt(txtNewPort.Text) > 65535 Then
             Label2.Visible = True
@@ -76,7 +82,7 @@ Public Class IPvalidate
     Private Sub IPvalidate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         DaltalinCom.IPvalidate_Fenster_activ = True
         ' Holen fills the fields when CallIPFromDLLForm is raised.
-        btnGetSetData.PerformClick()
+        btnGetSetData_Click(btnGetSetData, EventArgs.Empty)
 
         If DaltalinCom.NewIP = "2" Then
             btnSetNewData.Enabled = False

@@ -19,6 +19,7 @@ Public Class IpSettingsTest
     <TestCase("txtNewGateway", "gateway", "The Gateway is not in proper format!")>
     <TestCase("txtNewPort", "", "The Port field can not be empty")>
     <TestCase("txtNewPort", "65536", "Valid port numbers are 0 to 65535")>
+    <TestCase("txtNewPort", "50a0", "Please enter only number")>
     Public Sub WrongDataIsNamedAndNotSent(ByVal field As String, ByVal value As String, ByVal message As String)
         Using device As New StandIn()
             Dim daltalin As SolnoTia = device.Connect()
