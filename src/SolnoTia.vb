@@ -96,11 +96,13 @@ Public Class SolnoTia
         Try
             Cursor.Current = Cursors.WaitCursor
             tcpClnt = New System.Net.Sockets.TcpClient()
+            objText = New System.Text.StringBuilder()
             tcpClnt.Connect(IpAddr, Port)
             networkStream = tcpClnt.GetStream()
             tcpClnt.GetStream().BeginRead(arData, 0, 1024, AddressOf Rcv, Nothing)
             Return True
         Catch pErr As Exception
+            tcpClnt.Close()
             MsgBox(pErr.Message(), MsgBoxStyle.Critical, "Daltalin®")
             Return False
         Finally
@@ -150,6 +152,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & Ch2 & "|" & Ch3 & "|" & Ch4 & "|" & Ch5 & "|" & Ch6 & "|" & Ch7 & "|" & Ch8 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -161,6 +164,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & Ch2 & "|" & Ch3 & "|" & Ch4 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -172,6 +176,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & Ch2 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -183,6 +188,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -194,6 +200,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & Ch2 & "|" & Ch3 & "|" & Ch4 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -205,6 +212,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & Ch2 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -217,6 +225,7 @@ Public Class SolnoTia
             Me.Send("0|1|1|" & TOvalue & "|1|" & Ch1 & "|" & vbCrLf)
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
+            Pinging = True
             BGW.RunWorkerAsync()
 
         Catch ex As Exception
@@ -227,6 +236,7 @@ Public Class SolnoTia
 
     Public Sub TIMEOUT_DISABLE()
         Me.Send("0|0|0|0|0|" & vbCrLf)
+        Pinging = False
         BGW.WorkerSupportsCancellation = True
         BGW.CancelAsync()
     End Sub
@@ -1113,7 +1123,9 @@ Public Class SolnoTia
             Dim sendBytes As [Byte]() = Encoding.ASCII.GetBytes(txtMsg)
             Dim networkStream As System.Net.Sockets.NetworkStream = tcpClnt.GetStream()
 
-            networkStream.Write(sendBytes, 0, sendBytes.Length)
+            SyncLock networkStream
+                networkStream.Write(sendBytes, 0, sendBytes.Length)
+            End SyncLock
         Catch pErr As Exception
             tcpClnt.Close()
             RaiseEvent Disconnected()
@@ -1198,12 +1210,14 @@ Public Class SolnoTia
     Private Sub BuildString(ByVal Bytes() As Byte, ByVal offset As Integer, ByVal count As Integer)
         Dim Str As String
         Dim x As Integer
-        objText = New Text.StringBuilder
         For x = offset To (offset + count) - 1
             Str = ChrW(Bytes(x))
             objText.Append(Str)
+            If Str = vbLf Then
+                RaiseEvent Receive(objText.ToString)
+                objText = New Text.StringBuilder
+            End If
         Next
-        RaiseEvent Receive(objText.ToString)
     End Sub
 #End Region
 
@@ -1343,7 +1357,7 @@ Public Class SolnoTia
     Private Sub BGW_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGW.DoWork
         Do
             Threading.Thread.Sleep(100)
-            PING_SEND()
+            If IsOpen Then PING_SEND()
             If BGW.CancellationPending = True Then
                 Exit Do
             End If
@@ -1353,7 +1367,11 @@ Public Class SolnoTia
             e.Cancel = True
         End If
     End Sub
+    Private Sub BGW_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGW.RunWorkerCompleted
+        If Pinging Then BGW.RunWorkerAsync()
+    End Sub
     Private WithEvents BGW As New BackgroundWorker
+    Private Pinging As Boolean
 
     Public Delegate Sub DisconnectedEventHandler()
     Public Delegate Sub DuringConnectedEventHandler()

@@ -24,6 +24,28 @@ Public Class ConnectTest
         End Using
     End Sub
 
+    ' Each message ends with CR LF, and TCP may join two in one read or split one across two reads.
+    <Test>
+    Public Sub MessagesJoinedOrSplitInReadsAreEachParsed()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim daltalin As SolnoTia = OnUi(Function() New SolnoTia())
+        Dim connected As New ManualResetEvent(False)
+        AddHandler daltalin.FirstConnect, Sub() connected.Set()
+        Assert.IsTrue(OnUi(Function() daltalin.Connect("127.0.0.1", CType(listener.LocalEndpoint, Net.IPEndPoint).Port)))
+        Using device As Net.Sockets.TcpClient = listener.AcceptTcpClient()
+            Dim write As Action(Of String) = Sub(line) device.GetStream().Write(System.Text.Encoding.ASCII.GetBytes(line), 0, line.Length)
+            write("41FirstConnect|Ethernet relay stand-in ETH-41|127.0.0.1|255.0.0.0|127.0.0.1|5000|1|SN41|02-00-7F-00-00-01" & vbCrLf & "41Continuous|201|0" & vbCrLf)
+            Assert.IsTrue(connected.WaitOne(5000), "no FirstConnect")
+            Assert.IsTrue(Eventually(Function() daltalin.YM_Parse1 = "201"), daltalin.YM_Parse1)
+            write("41Continuous|2")
+            Thread.Sleep(300)
+            write("02|0" & vbCrLf)
+            Assert.IsTrue(Eventually(Function() daltalin.YM_Parse1 = "202"), daltalin.YM_Parse1)
+        End Using
+        listener.Stop()
+    End Sub
+
     <Test>
     Public Sub ConnectWhereNothingListensShowsTheErrorBoxAndReturnsFalse()
         Dim daltalin As SolnoTia = OnUi(Function() New SolnoTia())

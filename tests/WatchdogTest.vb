@@ -16,6 +16,42 @@ Public Class WatchdogTest
     End Sub
 
     <Test>
+    Public Sub EnableRightAfterDisableKeepsPinging()
+        Using device As New StandIn()
+            Dim daltalin As SolnoTia = device.Connect()
+            OnUiDo(Sub() daltalin.TIMEOUT_INTERVAL_AND_CHANNEL_64(27, 1, 2, 3, 4, 5, 6, 7, 8))
+            Assert.IsTrue(Eventually(Function() daltalin.YM_TimeOutActive = 1))
+            OnUiDo(Sub()
+                       daltalin.TIMEOUT_DISABLE()
+                       daltalin.TIMEOUT_INTERVAL_AND_CHANNEL_64(27, 1, 2, 3, 4, 5, 6, 7, 8)
+                   End Sub)
+            Thread.Sleep(1500)
+            Assert.AreEqual(1, daltalin.YM_TimeOutActive)
+            Assert.AreEqual(0, daltalin.YM_TimeOutTriggered)
+        End Using
+    End Sub
+
+    ' A lost line stops the pings without a Disconnected every 100 ms; connected again, they go on.
+    <Test>
+    Public Sub PingsPauseWhileDisconnectedAndGoOnAfterConnect()
+        Using device As New StandIn()
+            Dim daltalin As SolnoTia = device.Connect()
+            OnUiDo(Sub() daltalin.TIMEOUT_INTERVAL_AND_CHANNEL_64(150, 1, 2, 3, 4, 5, 6, 7, 8))
+            Dim disconnects As Integer = 0
+            AddHandler daltalin.Disconnected, Sub() Interlocked.Increment(disconnects)
+            Assert.IsTrue(OnUi(Function() daltalin.Disconnect()))
+            Thread.Sleep(500)
+            Dim seen As Integer = disconnects
+            Thread.Sleep(500)
+            Assert.AreEqual(seen, disconnects)
+            device.Connect(daltalin)
+            Thread.Sleep(3000)
+            Assert.AreEqual(1, daltalin.YM_TimeOutActive)
+            Assert.AreEqual(0, daltalin.YM_TimeOutTriggered)
+        End Using
+    End Sub
+
+    <Test>
     Public Sub ANewHostTurnsOffAWatchdogArmedBeforeItStarted()
         Using device As New StandIn()
             Dim earlier As SolnoTia = device.Connect()
