@@ -19,7 +19,7 @@ Public Class StatusTest
             If method <> "" Then OnUiDo(Sub() CallByName(daltalin, method, CallType.Method, Enumerable.Range(11, outputs).Select(Function(b) CObj(CStr(b))).ToArray()))
             Dim parsed As Func(Of String) = Function() String.Join("|", daltalin.YM_Parse1, daltalin.YM_Parse2, daltalin.YM_Parse3, daltalin.YM_Parse4, daltalin.YM_Parse5, daltalin.YM_Parse6, daltalin.YM_Parse7, daltalin.YM_Parse8)
             Assert.IsTrue(Eventually(Function() parsed() = expected), parsed())
-            Assert.Greater(statuses, 0)
+            Assert.IsTrue(Eventually(Function() statuses > 0))
         End Using
     End Sub
 End Class
