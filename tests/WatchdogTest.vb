@@ -10,17 +10,7 @@ Public Class WatchdogTest
             Assert.AreEqual(0, daltalin.YM_TimeOutTriggered)
             Assert.AreEqual("TimeOut = 0", daltalin.YM_TimeoutStatus)
             Assert.AreEqual("0", daltalin.YM_Parse1)
-            OnUiDo(Sub() daltalin.TIMEOUT_DISABLE())
-            Assert.IsTrue(Eventually(Function() daltalin.YM_TimeOutActive = 0))
-        End Using
-    End Sub
-
-    <Test>
-    Public Sub EnableRightAfterDisableKeepsPinging()
-        Using device As New StandIn()
-            Dim daltalin As SolnoTia = device.Connect()
-            OnUiDo(Sub() daltalin.TIMEOUT_INTERVAL_AND_CHANNEL_64(27, 1, 2, 3, 4, 5, 6, 7, 8))
-            Assert.IsTrue(Eventually(Function() daltalin.YM_TimeOutActive = 1))
+            ' Enabled again while the cancelled worker still finishes: the pings go on.
             OnUiDo(Sub()
                        daltalin.TIMEOUT_DISABLE()
                        daltalin.TIMEOUT_INTERVAL_AND_CHANNEL_64(27, 1, 2, 3, 4, 5, 6, 7, 8)
@@ -28,6 +18,8 @@ Public Class WatchdogTest
             Thread.Sleep(1500)
             Assert.AreEqual(1, daltalin.YM_TimeOutActive)
             Assert.AreEqual(0, daltalin.YM_TimeOutTriggered)
+            OnUiDo(Sub() daltalin.TIMEOUT_DISABLE())
+            Assert.IsTrue(Eventually(Function() daltalin.YM_TimeOutActive = 0))
         End Using
     End Sub
 
