@@ -81,7 +81,7 @@ Public Class UserLogin
         DaltalinCom.SET_NEW_USER_LOGIN("", "", "", "", ComboBox1.Text)
 
         ' Button2 empties the four text boxes and reads the emptied user back.
-        Button2.PerformClick()
+        Button2_Click(Button2, EventArgs.Empty)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -90,6 +90,6 @@ Public Class UserLogin
             DaltalinCom.SET_NEW_USER_LOGIN("", "", "", "", userIndex)
         Next
 
-        Button2.PerformClick()
+        Button2_Click(Button2, EventArgs.Empty)
     End Sub
 End Class
