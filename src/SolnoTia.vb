@@ -102,7 +102,6 @@ Public Class SolnoTia
             tcpClnt.GetStream().BeginRead(arData, 0, 1024, AddressOf Rcv, Nothing)
             Return True
         Catch pErr As Exception
-            tcpClnt.Close()
             MsgBox(pErr.Message(), MsgBoxStyle.Critical, "Daltalin®")
             Return False
         Finally

@@ -59,5 +59,6 @@ Public Class ConnectTest
         OnUiDo(Sub() box.Close())
         Assert.IsTrue(returned.WaitOne(5000))
         Assert.IsFalse(result)
+        Assert.IsFalse(daltalin.IsOpen)
     End Sub
 End Class
