@@ -32,7 +32,8 @@ Public Class WatchdogTest
             Dim disconnects As Integer = 0
             AddHandler daltalin.Disconnected, Sub() Interlocked.Increment(disconnects)
             Assert.IsTrue(OnUi(Function() daltalin.Disconnect()))
-            Thread.Sleep(500)
+            Assert.IsTrue(Eventually(Function() disconnects > 0))
+            Thread.Sleep(300)
             Dim seen As Integer = disconnects
             Thread.Sleep(500)
             Assert.AreEqual(seen, disconnects)
@@ -40,6 +41,7 @@ Public Class WatchdogTest
             Thread.Sleep(3000)
             Assert.AreEqual(1, daltalin.YM_TimeOutActive)
             Assert.AreEqual(0, daltalin.YM_TimeOutTriggered)
+            OnUiDo(Sub() daltalin.TIMEOUT_DISABLE())
         End Using
     End Sub
 
