@@ -93,7 +93,7 @@ Public Class IPvalidate
     End Sub
 
 
-    Private Sub Holen1(ByVal e As String) Handles DaltalinCom.CallINFOFromDLLForm
+    Private Sub HolenINFO(ByVal e As String) Handles DaltalinCom.CallINFOFromDLLForm
         Dim werte() As String
         ' The message needs a code and a text separated by "|".
         werte = Split(e, "|")

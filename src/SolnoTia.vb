@@ -716,11 +716,11 @@ Public Class SolnoTia
                 NewIP = CMD(6).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -755,11 +755,11 @@ Public Class SolnoTia
                 NewIP = CMD(8).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -811,11 +811,11 @@ Public Class SolnoTia
                 NewIP = CMD(12).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -828,11 +828,11 @@ Public Class SolnoTia
                 NewIP = CMD(2).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -848,11 +848,11 @@ Public Class SolnoTia
                 NewIP = CMD(3).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -876,11 +876,11 @@ Public Class SolnoTia
                 NewIP = CMD(5).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -920,11 +920,11 @@ Public Class SolnoTia
                 NewIP = CMD(9).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -951,11 +951,11 @@ Public Class SolnoTia
                 NewIP = CMD(6).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -990,11 +990,11 @@ Public Class SolnoTia
                 NewIP = CMD(8).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -1045,11 +1045,11 @@ Public Class SolnoTia
                 NewIP = CMD(12).Trim()
                 If IPvalidate_Fenster_activ = True Then
                     If NewIP = "1" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GG|" & "IP update was successful." & vbCrLf & vbCrLf & "The changes are accepted after disconnection and reconnected the power supply." & vbCrLf & vbCrLf & "After pushing the reset button on the device, then the device will have standard data")
                         New_IP_SET_OK()
                     End If
                     If NewIP = "2" Then
-                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnTestPost1), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
+                        asyncOpINFO.Post(New SendOrPostCallback(AddressOf OnINFOPost), "GR|" & "Device write protection is active." & vbCrLf & "To disable write protection, DIP switch 2 must be set to OFF.")
                     End If
                 End If
                 RaiseEvent DuringConnected()
@@ -1069,11 +1069,11 @@ Public Class SolnoTia
         RaiseEvent CallIPFromDLLForm(e)
     End Sub
 
-    Friend Sub OnTestPost1(ByVal obj As Object)
-        OnTested1(CStr(obj))
+    Friend Sub OnINFOPost(ByVal obj As Object)
+        OnSendINFO(CStr(obj))
     End Sub
     Friend Event CallINFOFromDLLForm As Info_Parameter_Uebergeben
-    Protected Overridable Sub OnTested1(ByVal e As String)
+    Protected Overridable Sub OnSendINFO(ByVal e As String)
         RaiseEvent CallINFOFromDLLForm(e)
     End Sub
 
