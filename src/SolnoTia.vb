@@ -8,8 +8,8 @@ Imports System.Threading
 
 Public Class SolnoTia
 
-    Private arData() As Byte = New [Byte](1024) {}
-    Private CloseStream As [Boolean]
+    Private arData() As Byte = New Byte(1024) {}
+    Private CloseStream As Boolean
     Private asyncOpIP As AsyncOperation = AsyncOperationManager.CreateOperation(Nothing)
     Private asyncOpINFO As AsyncOperation = AsyncOperationManager.CreateOperation(Nothing)
     Private asyncOpMSG As AsyncOperation = AsyncOperationManager.CreateOperation(Nothing)
@@ -61,7 +61,7 @@ Public Class SolnoTia
     Public YM_Parse7 As String
     Public YM_Parse8 As String
     Public YM_SecIndex As Integer
-    Public YM_TimeOutChecked As [Boolean]
+    Public YM_TimeOutChecked As Boolean
     Public YM_ProgrammSequenceAktive As Byte
     Public ReadOnly Property IsOpen() As Boolean
         Get
@@ -81,13 +81,7 @@ Public Class SolnoTia
 
     Public ReadOnly Property LocalIp() As String
         Get
-            Dim strHostName As String
-            Dim iphe As IPHostEntry
-            Dim ipadr() As IPAddress
-            strHostName = Dns.GetHostName()
-            iphe = Dns.GetHostEntry(strHostName)
-            ipadr = iphe.AddressList
-            Return ipadr(0).ToString()
+            Return Dns.GetHostEntry(Dns.GetHostName()).AddressList(0).ToString()
         End Get
     End Property
 
@@ -1107,19 +1101,19 @@ Public Class SolnoTia
     End Sub
 
 #Region "EthernetClient"
-    Shared IPvalidatetxtNewIP As [String]
-    Shared IPvalidatetxtNewSubmaske As [String]
-    Shared IPvalidatetxtNewGateway As [String]
-    Shared IPvalidatetxtNewPort As [String]
-    Shared YM_MSGBOXVariable As [String]
-    Friend NewIP As [String]
-    Friend IPvalidate_Fenster_activ As [Boolean]
+    Shared IPvalidatetxtNewIP As String
+    Shared IPvalidatetxtNewSubmaske As String
+    Shared IPvalidatetxtNewGateway As String
+    Shared IPvalidatetxtNewPort As String
+    Shared YM_MSGBOXVariable As String
+    Friend NewIP As String
+    Friend IPvalidate_Fenster_activ As Boolean
 
-    Private Function Send(ByVal txtMsg As [String]) As [Boolean]
+    Private Sub Send(ByVal txtMsg As String)
         Try
             txtMsg = txtMsg + vbCrLf
 
-            Dim sendBytes As [Byte]() = Encoding.ASCII.GetBytes(txtMsg)
+            Dim sendBytes As Byte() = Encoding.ASCII.GetBytes(txtMsg)
             Dim networkStream As System.Net.Sockets.NetworkStream = tcpClnt.GetStream()
 
             SyncLock networkStream
@@ -1129,7 +1123,7 @@ Public Class SolnoTia
             tcpClnt.Close()
             RaiseEvent Disconnected()
         End Try
-    End Function
+    End Sub
 
     Dim infiniteCounter As Integer
 
@@ -1235,9 +1229,8 @@ Public Class SolnoTia
         System.Array.Copy(BitConverter.GetBytes(keepAliveInterval), 0, buffer, 8, 4)
 
         Try
-            Dim res As Integer
             Dim inValue As Byte() = BitConverter.GetBytes(0)
-            res = tcpSocket.IOControl(IOControlCode.KeepAliveValues, buffer, inValue)
+            tcpSocket.IOControl(IOControlCode.KeepAliveValues, buffer, inValue)
         Catch ex As Exception
             Return False
         End Try
@@ -1247,110 +1240,110 @@ Public Class SolnoTia
     End Function
 
 
-    Dim intzahl As Integer
+    Dim intervalIndex As Integer
 
     Private Function Get_Interval(ByVal Data As String) As Integer
         Select Case Data
             Case "27"
-                intzahl = 0
+                intervalIndex = 0
             Case "31"
-                intzahl = 1
+                intervalIndex = 1
             Case "36"
-                intzahl = 2
+                intervalIndex = 2
             Case "41"
-                intzahl = 3
+                intervalIndex = 3
             Case "46"
-                intzahl = 4
+                intervalIndex = 4
             Case "51"
-                intzahl = 5
+                intervalIndex = 5
             Case "55"
-                intzahl = 6
+                intervalIndex = 6
             Case "60"
-                intzahl = 7
+                intervalIndex = 7
             Case "65"
-                intzahl = 8
+                intervalIndex = 8
             Case "70"
-                intzahl = 9
+                intervalIndex = 9
             Case "74"
-                intzahl = 10
+                intervalIndex = 10
             Case "79"
-                intzahl = 11
+                intervalIndex = 11
             Case "84"
-                intzahl = 12
+                intervalIndex = 12
             Case "89"
-                intzahl = 13
+                intervalIndex = 13
             Case "93"
-                intzahl = 14
+                intervalIndex = 14
             Case "98"
-                intzahl = 15
+                intervalIndex = 15
             Case "103"
-                intzahl = 16
+                intervalIndex = 16
             Case "108"
-                intzahl = 17
+                intervalIndex = 17
             Case "112"
-                intzahl = 18
+                intervalIndex = 18
             Case "117"
-                intzahl = 19
+                intervalIndex = 19
             Case "122"
-                intzahl = 20
+                intervalIndex = 20
             Case "127"
-                intzahl = 21
+                intervalIndex = 21
             Case "131"
-                intzahl = 22
+                intervalIndex = 22
             Case "136"
-                intzahl = 23
+                intervalIndex = 23
             Case "141"
-                intzahl = 24
+                intervalIndex = 24
             Case "146"
-                intzahl = 25
+                intervalIndex = 25
             Case "151"
-                intzahl = 26
+                intervalIndex = 26
             Case "155"
-                intzahl = 27
+                intervalIndex = 27
             Case "160"
-                intzahl = 28
+                intervalIndex = 28
             Case "165"
-                intzahl = 29
+                intervalIndex = 29
             Case "170"
-                intzahl = 30
+                intervalIndex = 30
             Case "174"
-                intzahl = 31
+                intervalIndex = 31
             Case "179"
-                intzahl = 32
+                intervalIndex = 32
             Case "184"
-                intzahl = 33
+                intervalIndex = 33
             Case "189"
-                intzahl = 34
+                intervalIndex = 34
             Case "193"
-                intzahl = 35
+                intervalIndex = 35
             Case "198"
-                intzahl = 36
+                intervalIndex = 36
             Case "203"
-                intzahl = 37
+                intervalIndex = 37
             Case "208"
-                intzahl = 38
+                intervalIndex = 38
             Case "212"
-                intzahl = 39
+                intervalIndex = 39
             Case "217"
-                intzahl = 40
+                intervalIndex = 40
             Case "222"
-                intzahl = 41
+                intervalIndex = 41
             Case "227"
-                intzahl = 42
+                intervalIndex = 42
             Case "231"
-                intzahl = 43
+                intervalIndex = 43
             Case "236"
-                intzahl = 44
+                intervalIndex = 44
             Case "241"
-                intzahl = 45
+                intervalIndex = 45
             Case "246"
-                intzahl = 46
+                intervalIndex = 46
             Case "251"
-                intzahl = 47
+                intervalIndex = 47
             Case "255"
-                intzahl = 48
+                intervalIndex = 48
         End Select
-        Return intzahl
+        Return intervalIndex
     End Function
 
     Private Sub BGW_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGW.DoWork
