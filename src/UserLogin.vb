@@ -20,9 +20,7 @@ Public Class UserLogin
 
         ' Index 2 is the third and last user, so the selection stays there; otherwise advancing
         ' raises SelectedIndexChanged, which loads the next user.
-        If (ComboBox1.SelectedIndex = 2) Then : Exit Sub
-
-        End If
+        If ComboBox1.SelectedIndex = 2 Then Exit Sub
 
         ComboBox1.SelectedIndex = ComboBox1.SelectedIndex + 1
     End Sub
@@ -61,11 +59,13 @@ Public Class UserLogin
         ComboBox1.SelectedIndex = 0
         ' NewIP "2" shows the write-protection notice and disables setting and deleting; reading
         ' with Button2 stays enabled.
-        If (DaltalinCom.NewIP = "2") Then : Label1.Visible = True
+        If DaltalinCom.NewIP = "2" Then
+            Label1.Visible = True
             btnSetNewData.Enabled = False
             Button3.Enabled = False
             Button4.Enabled = False
-        ElseIf (DaltalinCom.NewIP <> "2") Then : Label1.Visible = False
+        ElseIf DaltalinCom.NewIP <> "2" Then
+            Label1.Visible = False
             btnSetNewData.Enabled = True
             Button3.Enabled = True
             Button4.Enabled = True
