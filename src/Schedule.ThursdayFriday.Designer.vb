@@ -1,6 +1,3 @@
-Imports NorsaDex.YM
-Imports NorsaDex.YM.XCHECKBOX
-Imports NorsaDex.YM.XTABCONTROL
 Partial Public Class Schedule
     Inherits System.Windows.Forms.Form
 
