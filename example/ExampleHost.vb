@@ -25,7 +25,7 @@ Public Class MainWindow
         buttons.Controls.Add(New Label With {.Text = "Interval value:", .AutoSize = True})
         buttons.Controls.Add(interval)
         buttons.SetFlowBreak(interval, True)
-        For Each job As KeyValuePair(Of String, Action) In New Dictionary(Of String, Action) From {
+        For Each command As KeyValuePair(Of String, Action) In New Dictionary(Of String, Action) From {
                 {"IP settings", Sub() daltalin.CALL_IP_SETTINGS()},
                 {"User settings", Sub() daltalin.CALL_USER_SETTINGS()},
                 {"Schedule", Sub() daltalin.CALL_SCHEDULE_SETTINGS()},
@@ -36,8 +36,8 @@ Public Class MainWindow
                 {"Hardware reset", Sub() daltalin.HW_RESET()},
                 {"Disconnect", Sub() result.Text = "Disconnect: " & daltalin.Disconnect() & ", IsOpen: " & daltalin.IsOpen},
                 {"Local IP", Sub() result.Text = "LocalIp: " & daltalin.LocalIp}}
-            Dim button As New Button With {.Text = job.Key, .Width = 125}
-            AddHandler button.Click, Sub() job.Value.Invoke()
+            Dim button As New Button With {.Text = command.Key, .Width = 125}
+            AddHandler button.Click, Sub() command.Value.Invoke()
             buttons.Controls.Add(button)
         Next
         Controls.Add(buttons)
